@@ -1,0 +1,116 @@
+''' <summary>
+''' Lets the user edit the plot/department, work and crate tables in three grids, saves them through
+''' one TableAdapterManager, and opens barcode sheets for each table and for the staff.
+''' </summary>
+Public Class frmkoppeltabelen
+
+    ''' <summary>
+    ''' Commits only the pending edit of the plot/department grid, but UpdateAll still writes
+    ''' changed rows of all three tables.
+    ''' </summary>
+    Private Sub TabPerc_afdBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPerc_afdBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
+
+    End Sub
+
+    ''' <summary>
+    ''' ClearBeforeFill is True on each adapter, so every Fill replaces the rows of its table
+    ''' instead of appending to them.
+    ''' </summary>
+    Private Sub frmkoppeltabelen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TabfustTableAdapter.Fill(Me.PlukscanDataSet.tabfust)
+        Me.TabwerkTableAdapter.Fill(Me.PlukscanDataSet.tabwerk)
+        Me.TabPerc_afdTableAdapter.Fill(Me.PlukscanDataSet.tabPerc_afd)
+
+    End Sub
+
+    ''' <summary>
+    ''' Validate and EndEdit push the cell being edited into its DataRow; without them that last
+    ''' change would be missed by UpdateAll. UpdateAll inserts, then updates, then deletes; if it
+    ''' throws, Close is never reached.
+    ''' </summary>
+    Private Sub Butafsluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butafsluiten.Click
+        Me.Validate()
+        Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TabfustBindingSource.EndEdit()
+        Me.TabwerkBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Nothing is saved first; a new report instance is shown in the viewer of the shared
+    ''' frmafdrukform instance.
+    ''' </summary>
+    Private Sub butbarcodesmederwerkersafdrukken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butbarcodesmederwerkersafdrukken.Click
+        Dim rptbarcodesplukkerx As New rptbarcodesplukkers
+        frmafdrukform.CrystalReportViewer1.ReportSource = rptbarcodesplukkerx
+        frmafdrukform.Show()
+
+    End Sub
+
+    Private Sub Butbarcodeafdrukkenkoppeltabellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butbarcodeafdrukkenkoppeltabellen.Click
+        'barcodes afdrukken perceel / afd koppeltabel
+        Me.Validate()
+        Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TabfustBindingSource.EndEdit()
+        Me.TabwerkBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
+        Dim formafdrukken As Integer
+        ' hulpvar tells the sheet form which table to show: 1 here, 2 for work, 3 for crates.
+        Frmprinformbarcodeskoppeltabbelen.hulpvar = 1
+        ' Show followed by Refresh paints the sheet before the modal question appears, so
+        ' PrintForm1 has a drawn form to print.
+        Frmprinformbarcodeskoppeltabbelen.Show()
+        Frmprinformbarcodeskoppeltabbelen.Refresh()
+        formafdrukken = MsgBox("Barcode vel afdrukken  ? ", vbYesNo)
+        If formafdrukken = vbYes Then
+            Frmprinformbarcodeskoppeltabbelen.PrintForm1.Print()
+        End If
+        ' The sheet form is closed whether or not the user chose to print.
+        Frmprinformbarcodeskoppeltabbelen.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Same sequence as the plot/department button, with hulpvar 2.
+    ''' </summary>
+    Private Sub Butbarcodesafdrukkenwerkfust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butbarcodesafdrukkenwerkfust.Click
+        Me.Validate()
+        Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TabfustBindingSource.EndEdit()
+        Me.TabwerkBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
+        Dim formafdrukken As Integer
+        Frmprinformbarcodeskoppeltabbelen.hulpvar = 2
+        Frmprinformbarcodeskoppeltabbelen.Show()
+        Frmprinformbarcodeskoppeltabbelen.Refresh()
+        formafdrukken = MsgBox("Barcode vel afdrukken  ? ", vbYesNo)
+        If formafdrukken = vbYes Then
+            Frmprinformbarcodeskoppeltabbelen.PrintForm1.Print()
+            Frmprinformbarcodeskoppeltabbelen.Close()
+        End If
+        Frmprinformbarcodeskoppeltabbelen.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Same sequence again, with hulpvar 3.
+    ''' </summary>
+    Private Sub Barcodesafdrukkenfust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Barcodesafdrukkenfust.Click
+        Me.Validate()
+        Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TabfustBindingSource.EndEdit()
+        Me.TabwerkBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
+        Dim formafdrukken As Integer
+        Frmprinformbarcodeskoppeltabbelen.hulpvar = 3
+        Frmprinformbarcodeskoppeltabbelen.Show()
+        Frmprinformbarcodeskoppeltabbelen.Refresh()
+        formafdrukken = MsgBox("Barcode vel afdrukken  ? ", vbYesNo)
+        If formafdrukken = vbYes Then
+            Frmprinformbarcodeskoppeltabbelen.PrintForm1.Print()
+        End If
+        Frmprinformbarcodeskoppeltabbelen.Close()
+    End Sub
+End Class
