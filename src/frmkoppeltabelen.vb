@@ -20,9 +20,17 @@ Public Class frmkoppeltabelen
     ''' instead of appending to them.
     ''' </summary>
     Private Sub frmkoppeltabelen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A grid that shows its new row while its table fills loses the rows (under Mono), so the
+        ' new rows come back only after the fills.
+        For Each grid As DataGridView In {TabPerc_afdDataGridView, TabwerkDataGridView, TabfustDataGridView}
+            grid.AllowUserToAddRows = False
+        Next
         Me.TabfustTableAdapter.Fill(Me.PlukscanDataSet.tabfust)
         Me.TabwerkTableAdapter.Fill(Me.PlukscanDataSet.tabwerk)
         Me.TabPerc_afdTableAdapter.Fill(Me.PlukscanDataSet.tabPerc_afd)
+        For Each grid As DataGridView In {TabPerc_afdDataGridView, TabwerkDataGridView, TabfustDataGridView}
+            grid.AllowUserToAddRows = True
+        Next
 
     End Sub
 

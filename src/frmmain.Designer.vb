@@ -335,6 +335,7 @@ Partial Class frmmain
         Me.PlukscanDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.PlukscanDataGridView.AllowUserToAddRows = False
         Me.PlukscanDataGridView.AutoGenerateColumns = False
         Me.PlukscanDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.PlukscanDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TellerDataGridViewTextBoxColumn, Me.DatumtijdDataGridViewTextBoxColumn, Me.PercafdIDDataGridViewTextBoxColumn, Me.WerkIDDataGridViewTextBoxColumn, Me.FustIDDataGridViewTextBoxColumn, Me.PlukkerNRDataGridViewTextBoxColumn, Me.RijNRDataGridViewTextBoxColumn, Me.AantalfustDataGridViewTextBoxColumn, Me.RecordmodeDataGridViewTextBoxColumn, Me.StoptijdDataGridViewTextBoxColumn})

@@ -2736,3 +2736,235 @@ Partial Public Class plukscanDataSet
         End Property
     End Class
 End Class
+
+Namespace plukscanDataSetTableAdapters
+
+    '''<summary>
+    '''What the table adapters share: each fills its table from the table of the same name in the
+    '''database of the connection string, and saves given rows of it with parameterized SQL on the
+    '''key column. A table without a key gets inserts only.
+    '''</summary>
+    Partial Public MustInherit Class TableAdapterBase
+        Inherits Global.System.ComponentModel.Component
+
+        Private ReadOnly _tableName As String
+
+        Private ReadOnly _keyColumn As String
+
+        Private _clearBeforeFill As Boolean = True
+
+        Protected Sub New(ByVal tableName As String, ByVal keyColumn As String)
+            MyBase.New
+            Me._tableName = tableName
+            Me._keyColumn = keyColumn
+        End Sub
+
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        Friend Shared Function NewConnection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Return New Global.Mono.Data.Sqlite.SqliteConnection(Global.plukscan2011.My.MySettings.Default.plukscanConnectionString)
+        End Function
+
+        Protected Function FillTable(ByVal dataTable As Global.System.Data.DataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Using connection As Global.Mono.Data.Sqlite.SqliteConnection = NewConnection(), _
+                  adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM [" & Me._tableName & "]", connection)
+                Return adapter.Fill(dataTable)
+            End Using
+        End Function
+
+        '''<summary>
+        '''Sends the given rows' inserts, updates and deletes within the transaction; the caller
+        '''accepts the changes once all tables are saved.
+        '''</summary>
+        Friend Function Update(ByVal dataRows() As Global.System.Data.DataRow, ByVal transaction As Global.Mono.Data.Sqlite.SqliteTransaction) As Integer
+            If (dataRows.Length = 0) Then
+                Return 0
+            End If
+            Dim names As New Global.System.Collections.Generic.List(Of String)
+            For Each column As Global.System.Data.DataColumn In dataRows(0).Table.Columns
+                names.Add(column.ColumnName)
+            Next
+            Dim values As String = ""
+            Dim assignments As String = ""
+            For i As Integer = 0 To names.Count - 1
+                values = values & If(i = 0, "", ", ") & "@p" & i
+                assignments = assignments & If(i = 0, "", ", ") & "[" & names(i) & "] = @p" & i
+            Next
+            Using adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+                adapter.AcceptChangesDuringUpdate = false
+                adapter.InsertCommand = Me.NewCommand("INSERT INTO [" & Me._tableName & "] ([" & String.Join("], [", names) & "]) VALUES (" & values & ")", names, transaction)
+                If (Not (Me._keyColumn) Is Nothing) Then
+                    adapter.UpdateCommand = Me.NewCommand("UPDATE [" & Me._tableName & "] SET " & assignments & " WHERE [" & Me._keyColumn & "] = @key", names, transaction)
+                    adapter.DeleteCommand = Me.NewCommand("DELETE FROM [" & Me._tableName & "] WHERE [" & Me._keyColumn & "] = @key", New Global.System.Collections.Generic.List(Of String), transaction)
+                End If
+                Return adapter.Update(dataRows)
+            End Using
+        End Function
+
+        Private Function NewCommand(ByVal sql As String, ByVal names As Global.System.Collections.Generic.List(Of String), ByVal transaction As Global.Mono.Data.Sqlite.SqliteTransaction) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As New Global.Mono.Data.Sqlite.SqliteCommand(sql, transaction.Connection, transaction)
+            For i As Integer = 0 To names.Count - 1
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@p" & i) With {.SourceColumn = names(i)})
+            Next
+            If sql.Contains("@key") Then
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@key") With {.SourceColumn = Me._keyColumn, .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            End If
+            Return command
+        End Function
+    End Class
+
+    Partial Public Class plukscanTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("plukscan", "teller")
+        End Sub
+
+        Public Overridable Function Fill(ByVal dataTable As plukscanDataSet.plukscanDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+
+    Partial Public Class instellingenTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("instellingen", Nothing)
+        End Sub
+
+        Public Overridable Function Fill(ByVal dataTable As plukscanDataSet.instellingenDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+
+    Partial Public Class tabfustTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("tabfust", "fust_ID")
+        End Sub
+
+        Public Overridable Function Fill(ByVal dataTable As plukscanDataSet.tabfustDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+
+    Partial Public Class tabPerc_afdTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("tabPerc_afd", "Percafd_ID")
+        End Sub
+
+        Public Overridable Function Fill(ByVal dataTable As plukscanDataSet.tabPerc_afdDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+
+    Partial Public Class tabwerkTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New("tabwerk", "werk_ID")
+        End Sub
+
+        Public Overridable Function Fill(ByVal dataTable As plukscanDataSet.tabwerkDataTable) As Integer
+            Return Me.FillTable(dataTable)
+        End Function
+    End Class
+
+    '''<summary>
+    '''Saves the tables whose adapters are set in one transaction: the lookup tables before plukscan
+    '''for inserts and updates, plukscan before them for deletes.
+    '''</summary>
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+
+        Public Property UpdateOrder As UpdateOrderOption
+
+        Public Property plukscanTableAdapter As plukscanTableAdapter
+
+        Public Property instellingenTableAdapter As instellingenTableAdapter
+
+        Public Property tabfustTableAdapter As tabfustTableAdapter
+
+        Public Property tabPerc_afdTableAdapter As tabPerc_afdTableAdapter
+
+        Public Property tabwerkTableAdapter As tabwerkTableAdapter
+
+        '''<summary>
+        '''A failed UpdateAll leaves the data set as it was in any case: changes are accepted only
+        '''after the transaction is committed.
+        '''</summary>
+        Public Property BackupDataSetBeforeUpdate As Boolean
+
+        '''<summary>
+        '''Returns the number of rows saved.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As plukscanDataSet) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            'Parents first; deletes go through this list backwards.
+            Dim adapters() As TableAdapterBase = New TableAdapterBase() {Me.tabfustTableAdapter, Me.tabPerc_afdTableAdapter, Me.tabwerkTableAdapter, Me.instellingenTableAdapter, Me.plukscanTableAdapter}
+            Dim tables() As Global.System.Data.DataTable = New Global.System.Data.DataTable() {dataSet.tabfust, dataSet.tabPerc_afd, dataSet.tabwerk, dataSet.instellingen, dataSet.plukscan}
+            Dim states() As Global.System.Data.DataViewRowState = New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                Global.System.Array.Reverse(states)
+            End If
+            Dim result As Integer = 0
+            Using connection As Global.Mono.Data.Sqlite.SqliteConnection = TableAdapterBase.NewConnection()
+                connection.Open
+                Using transaction As Global.Mono.Data.Sqlite.SqliteTransaction = connection.BeginTransaction
+                    Try
+                        For Each state As Global.System.Data.DataViewRowState In states
+                            For i As Integer = 0 To adapters.Length - 1
+                                If (Not (adapters(i)) Is Nothing) Then
+                                    result = (result + adapters(i).Update(tables(i).Select(Nothing, Nothing, state), transaction))
+                                End If
+                            Next
+                        Next
+                        For i As Integer = adapters.Length - 1 To 0 Step -1
+                            If (Not (adapters(i)) Is Nothing) Then
+                                result = (result + adapters(i).Update(tables(i).Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted), transaction))
+                            End If
+                        Next
+                        transaction.Commit
+                    Catch
+                        transaction.Rollback
+                        Throw
+                    End Try
+                End Using
+            End Using
+            For i As Integer = 0 To adapters.Length - 1
+                If (Not (adapters(i)) Is Nothing) Then
+                    tables(i).AcceptChanges
+                End If
+            Next
+            Return result
+        End Function
+
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+
+            InsertUpdateDelete = 0
+
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace
