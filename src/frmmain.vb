@@ -412,7 +412,7 @@ Public Class frmmain
     End Sub
     ''' <summary>
     ''' Fills stoptijd in two passes and saves the result. Pass one gives every row either today's
-    ''' group start or an empty value. Pass two overwrites each row that has an earlier row for the
+    ''' group start or an empty value; a group start that is no time is left out. Pass two overwrites each row that has an earlier row for the
     ''' same plukker_NR with that earlier row's datumtijd. So only a picker's first scan keeps the
     ''' pass-one value.
     ''' </summary>
@@ -433,18 +433,19 @@ Public Class frmmain
 
             If Not IsDate(gb) Then
                 MsgBox("Start tijd is verkeerd ingevoerd en wordt niet in berekening grafiek verwerkt")
+            Else
+                ' Each row gets its own date part joined with the start time. A row dated on the 1st
+                ' with a group start of 07:30 therefore gets the 1st followed by 07:30.
+                For teller = 0 To PlukscanDataGridView.RowCount - 1
+                    PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Value =
+                        FormatDateTime(CDate(PlukscanDataGridView.Item("DatumtijdDataGridViewTextBoxColumn", teller).
+                                                 Value), DateFormat.ShortDate) & " " & gb
+                    PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Style.BackColor = Color.Red
+                Next
             End If
-            ' Each row gets its own date part joined with the start time. A row dated on the 1st
-            ' with a group start of 07:30 therefore gets the 1st followed by 07:30.
-            For teller = 0 To PlukscanDataGridView.RowCount - 1
-                PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Value =
-                    FormatDateTime(CDate(PlukscanDataGridView.Item("DatumtijdDataGridViewTextBoxColumn", teller).
-                                             Value), DateFormat.ShortDate) & " " & gb
-                PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Style.BackColor = Color.Red
-            Next
         Else
             For teller = 0 To PlukscanDataGridView.RowCount - 1
-                PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Value = ""
+                PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Value = DBNull.Value
                 PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Style.BackColor = Color.Yellow
             Next
         End If
