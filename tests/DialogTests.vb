@@ -1,0 +1,119 @@
+Imports System.IO
+
+''' <summary>Jobs 10 to 13: settings, lookup tables with their barcode sheets, and registration.</summary>
+Public Class DialogTests
+    Inherits JobTest
+
+    <Fact>
+    Public Sub InstellingenOkStoresTheFormAndShowsTheRowNumbers()
+        SaveSetting("plukscan", "instellingen", "begintijdgroep", "07:30")
+        Dim main As frmmain = Start()
+        Answer(AddressOf main.Butinstellingen.PerformClick,
+               Sub(f)
+                   Dim settings As frminstellingen = CType(f, frminstellingen)
+                   Assert.Equal("07:30", settings.txtbegintijdgroep.Text)
+                   settings.txtcompoort.Text = "1"
+                   settings.chkrijnummerweergeven.Checked = True
+                   settings.chkbegintijdgebruikenvoorkgberekening.Checked = True
+                   settings.Butok.PerformClick()
+               End Sub)
+        Assert.Equal({"1", "True", "False", "True", "07:30"}, {"compoort", "rijnummerweergeven", "plukscandatfileeerstwissen", "begintijdgebruikenvoorkgberekening", "begintijdgroep"}.Select(Function(k) GetSetting("plukscan", "instellingen", k)))
+        Assert.True(main.PlukscanDataGridView.Columns("RijNRDataGridViewTextBoxColumn").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub InstellingenAnnulerenStoresNothing()
+        Dim main As frmmain = Start()
+        Answer(AddressOf main.Butinstellingen.PerformClick,
+               Sub(f)
+                   CType(f, frminstellingen).txtcompoort.Text = "3"
+                   CType(f, frminstellingen).Butannuleren.PerformClick()
+               End Sub)
+        Assert.Equal("", GetSetting("plukscan", "instellingen", "compoort"))
+    End Sub
+
+    <Fact>
+    Public Sub InstallingAScanProgramOnAMissingPortWritesNoIniFile()
+        Dim main As frmmain = Start()
+        Answer(AddressOf main.Butinstellingen.PerformClick,
+               Sub(f)
+                   Dim settings As frminstellingen = CType(f, frminstellingen)
+                   settings.txtcompoort.Text = "99"
+                   Answer(AddressOf settings.Button1.PerformClick, Reply(DialogResult.OK, "Com poort 99 is niet aanwezig"))
+                   settings.Butannuleren.PerformClick()
+               End Sub)
+        Assert.False(File.Exists("C:/plukscan/ag_load.ini"))
+    End Sub
+
+    <Fact>
+    Public Sub KoppelTabellenSavesAChangedCrate()
+        Dim main As frmmain = Start()
+        main.Butkoppeltabellen.PerformClick()
+        Dim tables As frmkoppeltabelen = plukscan2011.My.MyProject.Forms.frmkoppeltabelen
+        Dim grid As DataGridView = tables.TabfustDataGridView
+        Assert.Equal(2, grid.Rows.Count - 1)
+        grid.CurrentCell = grid.Rows(1).Cells(1)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "Kuub kist"
+        grid.EndEdit()
+        tables.Butafsluiten.PerformClick()
+        Assert.Equal("Kuub kist", Query("SELECT omschrijving FROM tabfust WHERE fust_ID = 'F02'").Rows(0)(0))
+        Assert.False(tables.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub APlotSheetOfElevenStartsASecondColumnAndPrintsAfterYes()
+        Execute("INSERT INTO tabPerc_afd (Percafd_ID, omschrijving) VALUES ('P03', 'c'), ('P04', 'd'), ('P05', 'e'), ('P06', 'f'), ('P07', 'g'), ('P08', 'h'), ('P09', 'i'), ('P10', 'j'), ('P11', 'k')")
+        Dim main As frmmain = Start()
+        main.Butkoppeltabellen.PerformClick()
+        Dim tables As frmkoppeltabelen = plukscan2011.My.MyProject.Forms.frmkoppeltabelen
+        Dim eleventh As Drawing.Point
+        Answer(AddressOf tables.Butbarcodeafdrukkenkoppeltabellen.PerformClick,
+               Sub(f)
+                   eleventh = plukscan2011.My.MyProject.Forms.Frmprinformbarcodeskoppeltabbelen.Controls.OfType(Of Label).First(Function(l) l.Text = "P11").Location
+                   Reply(DialogResult.Yes, "Barcode vel afdrukken")(f)
+               End Sub)
+        Assert.Equal(New Drawing.Point(255, 20), eleventh)
+        Assert.True(File.Exists("document.png"))
+    End Sub
+
+    <Fact>
+    Public Sub MedewerkerBarcodesOpenTheirReport()
+        Dim main As frmmain = Start()
+        main.Butkoppeltabellen.PerformClick()
+        plukscan2011.My.MyProject.Forms.frmkoppeltabelen.butbarcodesmederwerkersafdrukken.PerformClick()
+        Assert.IsType(Of rptbarcodesplukkers)(plukscan2011.My.MyProject.Forms.frmafdrukform.CrystalReportViewer1.ReportSource)
+    End Sub
+
+    Private Function OpenRegistratie() As frmregistratie
+        Start().Butregistratie.PerformClick()
+        Dim registration As frmregistratie = plukscan2011.My.MyProject.Forms.frmregistratie
+        Assert.Equal(registration.lblreturncode.Text, Strings.Right(CStr(Year(Now) * Val(plukscan2011.beveiliging.GetVolumeSN("C"))), 8))
+        Return registration
+    End Function
+
+    <Fact>
+    Public Sub ARefusedCodeCanBeTriedAgainOrIsStoredAsTheTrial()
+        Dim registration As frmregistratie = OpenRegistratie()
+        registration.txtBedrijfsnaam.Text = "Fruitbedrijf De Boomgaard"
+        registration.txtregistratiecode.Text = "4711"
+        Answer(AddressOf registration.Butregistreren.PerformClick, Reply(DialogResult.Yes, "Toegangs code komt niet overeen"))
+        Assert.True(registration.Visible)
+        Assert.Equal("", GetSetting("Plukscan", "instellingen", "bedrijfsnaam"))
+        Dim answers As New List(Of Action(Of Form)) From {Reply(DialogResult.No)}
+        If Month(Now) > 1 Then answers.Add(Reply(DialogResult.OK, "Registreer het plukscan programma"))
+        answers.Add(Reply(DialogResult.OK, "Vraag zo snel mogelijk een toegangscode aan"))
+        Answer(AddressOf registration.Butregistreren.PerformClick, answers.ToArray())
+        Assert.False(registration.Visible)
+        Assert.Equal(If(Month(Now) > 1, "Niet geregistreerd ( Demo ).", "Fruitbedrijf De Boomgaard"), GetSetting("Plukscan", "instellingen", "bedrijfsnaam"))
+        Assert.Equal("4711", GetSetting("Plukscan", "instellingen", "registratiecode"))
+        Assert.False(registratie)
+    End Sub
+
+    <Fact>
+    Public Sub CodeOpvragenWithTheDemoNameAsksForARealName()
+        Dim registration As frmregistratie = OpenRegistratie()
+        Answer(AddressOf registration.codeopvragen.PerformClick, Reply(DialogResult.Yes, "Zorg dat de bedrijfsnaam is ingevuld"), Reply(DialogResult.OK, "Bedrijfsnaam is niet ingevuld"))
+        Assert.True(registration.Visible)
+    End Sub
+End Class
