@@ -18,6 +18,7 @@ Public Class frmmain
 
         If compoort = "" Then
             MsgBox("Stel compoort in A.U.B.", MsgBoxStyle.Exclamation)
+            Exit Sub
         End If
 
         Dim MyResponse As Integer
