@@ -413,7 +413,7 @@ Public Class frmmain
     End Sub
     ''' <summary>
     ''' Fills stoptijd in two passes and saves the result. Pass one gives every row either today's
-    ''' group start or an empty value; a group start that is no time is left out. Pass two overwrites each row that has an earlier row for the
+    ''' group start or an empty value. Pass two overwrites each row that has an earlier row for the
     ''' same plukker_NR with that earlier row's datumtijd. So only a picker's first scan keeps the
     ''' pass-one value.
     ''' </summary>
@@ -432,6 +432,7 @@ Public Class frmmain
             Else : gb = InputBox("Geef begintijd van groep als u een overzicht wil van KG per uur ( UU:MM) ")
             End If
 
+            ' A start time that is no time is left out, as the message says.
             If Not IsDate(gb) Then
                 MsgBox("Start tijd is verkeerd ingevoerd en wordt niet in berekening grafiek verwerkt")
             Else
