@@ -34,6 +34,26 @@ Public Class frmkoppeltabelen
 
     End Sub
 
+    ' Under Mono a grid turns its new row into a row of its table as soon as the row is entered, and
+    ' loses that row or fails while the current cell still stands in it; so a click on the new row
+    ' first steps to the row above it. What is typed stays only when the row is committed at the end
+    ' of each cell edit, and a row that was entered but left empty is taken back when the grid is left.
+    Private Sub Grids_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles TabPerc_afdDataGridView.RowEnter, TabwerkDataGridView.RowEnter, TabfustDataGridView.RowEnter
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If e.RowIndex = grid.NewRowIndex AndAlso grid.Rows.Count > CType(grid.DataSource, BindingSource).Count AndAlso Control.MouseButtons = MouseButtons.Left Then
+            If e.RowIndex > 0 Then grid.CurrentCell = grid(e.ColumnIndex, e.RowIndex - 1) Else grid.CurrentCell = Nothing
+        End If
+    End Sub
+
+    Private Sub Grids_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles TabPerc_afdDataGridView.CellEndEdit, TabwerkDataGridView.CellEndEdit, TabfustDataGridView.CellEndEdit
+        CType(CType(sender, DataGridView).DataSource, BindingSource).EndEdit()
+    End Sub
+
+    Private Sub Grids_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles TabPerc_afdDataGridView.Leave, TabwerkDataGridView.Leave, TabfustDataGridView.Leave
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If grid.CurrentRow IsNot Nothing AndAlso grid.CurrentRow.IsNewRow Then CType(grid.DataSource, BindingSource).CancelEdit()
+    End Sub
+
     ''' <summary>
     ''' Validate and EndEdit push the cell being edited into its DataRow; without them that last
     ''' change would be missed by UpdateAll. UpdateAll inserts, then updates, then deletes; if it

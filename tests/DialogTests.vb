@@ -46,18 +46,21 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub KoppelTabellenSavesAChangedCrate()
+    Public Sub KoppelTabellenSavesACrateAddedInTheNewRow()
         Dim main As frmmain = Start()
         main.Butkoppeltabellen.PerformClick()
         Dim tables As frmkoppeltabelen = plukscan2011.My.MyProject.Forms.frmkoppeltabelen
         Dim grid As DataGridView = tables.TabfustDataGridView
         Assert.Equal(2, grid.Rows.Count - 1)
-        grid.CurrentCell = grid.Rows(1).Cells(1)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = "Kuub kist"
-        grid.EndEdit()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+        Dim row As Integer = grid.CurrentCell.RowIndex
+        For Each value As String In {"F03", "Doos", "5"}
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = value
+            If grid.CurrentCell.ColumnIndex < 2 Then grid.CurrentCell = grid(grid.CurrentCell.ColumnIndex + 1, row) Else grid.EndEdit()
+        Next
         tables.Butafsluiten.PerformClick()
-        Assert.Equal("Kuub kist", Query("SELECT omschrijving FROM tabfust WHERE fust_ID = 'F02'").Rows(0)(0))
+        Assert.Equal({"Doos", "5"}, Query("SELECT omschrijving, gewicht FROM tabfust WHERE fust_ID = 'F03'").Rows(0).ItemArray.Select(Function(v) v.ToString()))
         Assert.False(tables.Visible)
     End Sub
 
