@@ -4,8 +4,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Imports CrystalDecisions.CrystalReports.Engine
-
 Public Class rptoverzichtpermedewerker
     Inherits ReportClass
 

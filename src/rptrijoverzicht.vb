@@ -4,8 +4,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Imports CrystalDecisions.CrystalReports.Engine
-
 Public Class rptrijoverzicht
     Inherits ReportClass
 

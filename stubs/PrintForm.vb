@@ -1,9 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, which can't be had here. There is
 ' no printer on this machine: Print draws the form as it stands and writes it as a PNG file instead.
-Imports System.ComponentModel
-Imports System.Drawing.Imaging
-Imports System.Drawing.Printing
-
 Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
     Public Class PrintForm

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>Jobs 10 to 13: settings, lookup tables with their barcode sheets, and registration.</summary>
 Public Class DialogTests
     Inherits JobTest

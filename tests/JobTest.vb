@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Mono.Data.Sqlite
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>Jobs 2 to 9 of the main window.</summary>
 Public Class MainWindowTests
     Inherits JobTest
