@@ -2949,9 +2949,13 @@ Namespace plukscanDataSetTableAdapters
                     End Try
                 End Using
             End Using
+            'Row by row, as a data adapter accepts them: a whole table's AcceptChanges resets the lists
+            'bound to it, and a grid that is moving its current cell fails on that (under Mono).
             For i As Integer = 0 To adapters.Length - 1
                 If (Not (adapters(i)) Is Nothing) Then
-                    tables(i).AcceptChanges
+                    For Each row As Global.System.Data.DataRow In tables(i).Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added Or Global.System.Data.DataViewRowState.ModifiedCurrent Or Global.System.Data.DataViewRowState.Deleted)
+                        row.AcceptChanges
+                    Next
                 End If
             Next
             Return result

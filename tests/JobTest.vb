@@ -104,6 +104,12 @@ Public MustInherit Class JobTest
                End Sub
     End Function
 
+    ''' <summary>Presses a key in a control as the message loop hands it on, before the control's own handling.</summary>
+    Protected Shared Sub Press(ByVal control As Control, ByVal key As Keys)
+        control.PreProcessMessage(Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero))
+        Application.DoEvents()
+    End Sub
+
     Protected Shared Sub Execute(ByVal sql As String)
         Using connection As New SqliteConnection("Data Source=C:/plukscan/plukscan.mdb"), command As New SqliteCommand(sql, connection)
             connection.Open()

@@ -20,14 +20,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AFinishedCellEditIsSavedAtOnce()
+    Public Sub ACellEditEndedWithReturnOrTabIsSavedAtOnce()
         Dim main As frmmain = Start()
         Dim grid As DataGridView = main.PlukscanDataGridView
         grid.CurrentCell = grid.Rows(1).Cells("PlukkerNRDataGridViewTextBoxColumn")
         grid.BeginEdit(True)
         grid.EditingControl.Text = "21"
-        grid.EndEdit()
-        Assert.Equal(21L, CLng(Query("SELECT plukker_NR FROM plukscan WHERE teller = 2").Rows(0)(0)))
+        Press(grid.EditingControl, Keys.Return)
+        Assert.Equal(2, grid.CurrentCell.RowIndex)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "22"
+        Press(grid.EditingControl, Keys.Tab)
+        Assert.Equal({21L, 22L}, Query("SELECT plukker_NR FROM plukscan WHERE teller IN (2, 3) ORDER BY teller").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
+        Assert.Equal("AantalfustDataGridViewTextBoxColumn", grid.Columns(grid.CurrentCell.ColumnIndex).Name)
     End Sub
 
     <Fact>
