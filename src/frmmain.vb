@@ -578,6 +578,36 @@ Public Class frmmain
     End Sub
 
     ''' <summary>
+    ''' The combo box columns store an ID and show its description. Mono's grid does neither by
+    ''' itself: it shows the ID, opens the list on the item its binding source stands on and stores
+    ''' the chosen item's description. So a cell shows the description of its ID, the list opens on
+    ''' the cell's own item, and a description stored in a cell is put back as its ID.
+    ''' </summary>
+    Private Function ComboLookup(ByVal columnIndex As Integer, ByVal value As Object, ByVal fromDescription As Boolean) As Object
+        Dim column As DataGridViewComboBoxColumn = TryCast(PlukscanDataGridView.Columns(columnIndex), DataGridViewComboBoxColumn)
+        If column IsNot Nothing Then
+            For Each item As DataRowView In CType(column.DataSource, BindingSource)
+                If item(If(fromDescription, column.DisplayMember, column.ValueMember)).Equals(value) Then Return item(If(fromDescription, column.ValueMember, column.DisplayMember))
+            Next
+        End If
+        Return Nothing
+    End Function
+
+    Private Sub PlukscanDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles PlukscanDataGridView.CellFormatting
+        Dim description As Object = ComboLookup(e.ColumnIndex, e.Value, False)
+        If description IsNot Nothing Then e.Value = description : e.FormattingApplied = True
+    End Sub
+
+    Private Sub PlukscanDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles PlukscanDataGridView.EditingControlShowing
+        If TypeOf e.Control Is ComboBox Then CType(e.Control, ComboBox).SelectedValue = PlukscanDataGridView.CurrentCell.Value
+    End Sub
+
+    Private Sub PlukscanDataGridView_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles PlukscanDataGridView.CellValueChanged
+        Dim id As Object = ComboLookup(e.ColumnIndex, PlukscanDataGridView(e.ColumnIndex, e.RowIndex).Value, True)
+        If id IsNot Nothing Then PlukscanDataGridView(e.ColumnIndex, e.RowIndex).Value = id
+    End Sub
+
+    ''' <summary>
     ''' Handling this event replaces the grid's own error dialog with this message. Because
     ''' ThrowException is left False, the error is not rethrown.
     ''' </summary>

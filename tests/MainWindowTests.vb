@@ -36,6 +36,21 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ComboCellsShowTheDescriptionAndStoreTheChosenItemsID()
+        Dim main As frmmain = Start()
+        Dim grid As DataGridView = main.PlukscanDataGridView
+        Assert.Equal({"Zuid", "Plukken", "Bak"}, {"PercafdIDDataGridViewTextBoxColumn", "WerkIDDataGridViewTextBoxColumn", "FustIDDataGridViewTextBoxColumn"}.Select(Function(c) CStr(grid.Rows(2).Cells(c).FormattedValue)))
+        grid.CurrentCell = grid.Rows(2).Cells("FustIDDataGridViewTextBoxColumn")
+        grid.BeginEdit(True)
+        Press(grid.EditingControl, Keys.Return)
+        grid.CurrentCell = grid.Rows(0).Cells("FustIDDataGridViewTextBoxColumn")
+        grid.BeginEdit(True)
+        CType(grid.EditingControl, ComboBox).SelectedIndex = 1
+        Press(grid.EditingControl, Keys.Return)
+        Assert.Equal({"F02", "F02"}, Query("SELECT fust_ID FROM plukscan WHERE teller IN (1, 3) ORDER BY teller").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+    End Sub
+
+    <Fact>
     Public Sub ToolbarDeleteAndSaveRemoveTheCurrentRow()
         Dim main As frmmain = Start()
         main.PlukscanDataGridView.CurrentCell = main.PlukscanDataGridView.Rows(2).Cells(1)
