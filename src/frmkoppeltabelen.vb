@@ -34,24 +34,38 @@ Public Class frmkoppeltabelen
 
     End Sub
 
-    ' Under Mono a grid turns its new row into a row of its table as soon as the row is entered, and
-    ' loses that row or fails while the current cell still stands in it; so a click on the new row
-    ' first steps to the row above it. What is typed stays only when the row is committed at the end
-    ' of each cell edit, and a row that was entered but left empty is taken back when the grid is left.
+    ' Under Mono a grid turns its new row into a row of its table as soon as the row is entered, by a
+    ' click or a key, and loses that row or fails while the current cell still stands in it; so
+    ' entering the new row first steps to the first cell of the row above it, and the added row is
+    ' entered in its first column. Mono still takes the row added before for a new row in the making
+    ' (CancelEdit clears that, and Mono then adds the row itself), and gives each row that the table
+    ' commits one more last row of its own, of which the grid needs just one. What is typed stays
+    ' only when the row is committed at the end of each cell edit, and a new row left empty is taken
+    ' back when the grid is left.
     Private Sub Grids_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles TabPerc_afdDataGridView.RowEnter, TabwerkDataGridView.RowEnter, TabfustDataGridView.RowEnter
         Dim grid As DataGridView = CType(sender, DataGridView)
-        If e.RowIndex = grid.NewRowIndex AndAlso grid.Rows.Count > CType(grid.DataSource, BindingSource).Count AndAlso Control.MouseButtons = MouseButtons.Left Then
-            If e.RowIndex > 0 Then grid.CurrentCell = grid(e.ColumnIndex, e.RowIndex - 1) Else grid.CurrentCell = Nothing
+        If e.RowIndex = grid.NewRowIndex AndAlso grid.Rows.Count > CType(grid.DataSource, BindingSource).Count Then
+            grid.CancelEdit()
+            If grid.CurrentCell.RowIndex <> grid.NewRowIndex Then Exit Sub
+            If e.RowIndex > 0 Then grid.CurrentCell = grid(0, e.RowIndex - 1) Else grid.CurrentCell = Nothing
         End If
     End Sub
 
     Private Sub Grids_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles TabPerc_afdDataGridView.CellEndEdit, TabwerkDataGridView.CellEndEdit, TabfustDataGridView.CellEndEdit
-        CType(CType(sender, DataGridView).DataSource, BindingSource).EndEdit()
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        Dim source As BindingSource = CType(grid.DataSource, BindingSource)
+        source.RaiseListChangedEvents = grid.Rows.Count <= source.Count
+        source.EndEdit()
+        source.RaiseListChangedEvents = True
     End Sub
 
     Private Sub Grids_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles TabPerc_afdDataGridView.Leave, TabwerkDataGridView.Leave, TabfustDataGridView.Leave
         Dim grid As DataGridView = CType(sender, DataGridView)
-        If grid.CurrentRow IsNot Nothing AndAlso grid.CurrentRow.IsNewRow Then CType(grid.DataSource, BindingSource).CancelEdit()
+        Dim source As BindingSource = CType(grid.DataSource, BindingSource)
+        If TypeOf source.Current Is DataRowView AndAlso CType(source.Current, DataRowView).IsNew Then
+            grid.CurrentCell = Nothing
+            source.CancelEdit()
+        End If
     End Sub
 
     ''' <summary>

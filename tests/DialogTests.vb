@@ -44,21 +44,20 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub KoppelTabellenSavesACrateAddedInTheNewRow()
+    Public Sub KoppelTabellenSavesAChangeEndedWithReturnAndTheCratesTypedAfterIt()
         Dim main As frmmain = Start()
         main.Butkoppeltabellen.PerformClick()
         Dim tables As frmkoppeltabelen = plukscan2011.My.MyProject.Forms.frmkoppeltabelen
         Dim grid As DataGridView = tables.TabfustDataGridView
-        Assert.Equal(2, grid.Rows.Count - 1)
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
-        Dim row As Integer = grid.CurrentCell.RowIndex
-        For Each value As String In {"F03", "Doos", "5"}
+        grid.CurrentCell = grid(1, 1)
+        For Each typed As Tuple(Of String, Keys) In {Tuple.Create("Bakje", Keys.Return), Tuple.Create("F03", Keys.Tab), Tuple.Create("Doos", Keys.Tab),
+                                                     Tuple.Create("5", Keys.Return), Tuple.Create("F04", Keys.Tab), Tuple.Create("Pot", Keys.Tab), Tuple.Create("1", Keys.Return), Tuple.Create("F05", Keys.Tab)}
             grid.BeginEdit(True)
-            grid.EditingControl.Text = value
-            If grid.CurrentCell.ColumnIndex < 2 Then grid.CurrentCell = grid(grid.CurrentCell.ColumnIndex + 1, row) Else grid.EndEdit()
+            grid.EditingControl.Text = typed.Item1
+            Press(grid.EditingControl, typed.Item2)
         Next
         tables.Butafsluiten.PerformClick()
-        Assert.Equal({"Doos", "5"}, Query("SELECT omschrijving, gewicht FROM tabfust WHERE fust_ID = 'F03'").Rows(0).ItemArray.Select(Function(v) v.ToString()))
+        Assert.Equal({"F01 Kist 300", "F02 Bakje 20", "F03 Doos 5", "F04 Pot 1", "F05  "}, Query("SELECT * FROM tabfust ORDER BY fust_ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
         Assert.False(tables.Visible)
     End Sub
 
