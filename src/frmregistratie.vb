@@ -5,9 +5,18 @@ Imports plukscan2011.beveiliging
 ''' </summary>
 Public Class frmregistratie
 
+    ''' <summary>
+    ''' Alt+U closes this dialog before Alt is let go, and at the start no other window of the program
+    ''' is there to see Alt released; Mono would then take every key typed into the main grid for Alt
+    ''' with that key. So its keyboard lets go of the keys held down, as it does when a window loses
+    ''' the focus.
+    ''' </summary>
     Private Sub frmregistratie_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If probeerversie Then
         End If
+        Dim x11 As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        Dim keyboard As Object = If(x11 Is Nothing, Nothing, x11.GetField("Keyboard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+        If keyboard IsNot Nothing Then keyboard.GetType().GetMethod("ResetKeyState").Invoke(keyboard, New Object() {IntPtr.Zero, Nothing})
     End Sub
 
     ''' <summary>

@@ -111,6 +111,16 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub RegistratieUitstellenWithAltLetsGoOfAlt()
+        Dim registration As frmregistratie = OpenRegistratie()
+        Dim keyboard As Object = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        CType(keyboard.GetType().GetField("key_state_table", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(keyboard), Byte())(Keys.Menu) = &H80
+        Assert.Equal(Keys.Alt, Control.ModifierKeys)
+        registration.Butregistratieuitstellen.PerformClick()
+        Assert.Equal(Keys.None, Control.ModifierKeys)
+    End Sub
+
+    <Fact>
     Public Sub CodeOpvragenWithTheDemoNameAsksForARealName()
         Dim registration As frmregistratie = OpenRegistratie()
         Answer(AddressOf registration.codeopvragen.PerformClick, Reply(DialogResult.Yes, "Zorg dat de bedrijfsnaam is ingevuld"), Reply(DialogResult.OK, "Bedrijfsnaam is niet ingevuld"))
