@@ -432,9 +432,12 @@ Public Class frmmain
             Else : gb = InputBox("Geef begintijd van groep als u een overzicht wil van KG per uur ( UU:MM) ")
             End If
 
-            ' A start time that is no time is left out, as the message says.
+            ' A start time that is no time is left out, as the message says: the first scans get none.
             If Not IsDate(gb) Then
                 MsgBox("Start tijd is verkeerd ingevoerd en wordt niet in berekening grafiek verwerkt")
+                For teller = 0 To PlukscanDataGridView.RowCount - 1
+                    PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller).Value = DBNull.Value
+                Next
             Else
                 ' Each row gets its own date part joined with the start time. A row dated on the 1st
                 ' with a group start of 07:30 therefore gets the 1st followed by 07:30.

@@ -95,7 +95,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub KgPerUurStartsTheFirstScansAtTheStoredStartTime()
+    Public Sub KgPerUurStartsTheFirstScansAtTheStoredStartTimeOrNoneWhenItIsNoTime()
         SaveSetting("plukscan", "instellingen", "begintijdgebruikenvoorkgberekening", "True")
         SaveSetting("plukscan", "instellingen", "begintijdgroep", "07:30")
         Dim main As frmmain = Start()
@@ -103,6 +103,7 @@ Public Class MainWindowTests
         Assert.Equal(New Object() {#12/18/2026 7:30:00 AM#, #12/18/2026 7:30:00 AM#, #12/18/2026 7:30:00 AM#, #12/18/2026 8:00:00 AM#, #12/18/2026 8:30:00 AM#, #12/18/2026 9:00:00 AM#}, Stoptijden())
         SaveSetting("plukscan", "instellingen", "begintijdgroep", "half acht")
         Answer(AddressOf main.butkgperuur.PerformClick, Reply(DialogResult.OK, "Start tijd is verkeerd ingevoerd"))
+        Assert.Equal(New Object() {DBNull.Value, DBNull.Value, DBNull.Value, #12/18/2026 8:00:00 AM#, #12/18/2026 8:30:00 AM#, #12/18/2026 9:00:00 AM#}, Stoptijden())
     End Sub
 
     <Fact>
