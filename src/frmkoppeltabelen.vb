@@ -44,18 +44,61 @@ Public Class frmkoppeltabelen
     ' back when the grid is left.
     Private Sub Grids_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles TabPerc_afdDataGridView.RowEnter, TabwerkDataGridView.RowEnter, TabfustDataGridView.RowEnter
         Dim grid As DataGridView = CType(sender, DataGridView)
-        If e.RowIndex = grid.NewRowIndex AndAlso grid.Rows.Count > CType(grid.DataSource, BindingSource).Count Then
+        If e.RowIndex = grid.NewRowIndex AndAlso grid.Rows.Count > CType(grid.DataSource, BindingSource).Count AndAlso Not steppingOn Then
             grid.CancelEdit()
             If grid.CurrentCell.RowIndex <> grid.NewRowIndex Then Exit Sub
             If e.RowIndex > 0 Then grid.CurrentCell = grid(0, e.RowIndex - 1) Else grid.CurrentCell = Nothing
         End If
     End Sub
 
+    ' Mono takes an added row back at any move of the current cell, within the row too, and then
+    ' steps into its last row and adds a row again, which the next move commits without its ID. So a
+    ' new row left untouched is taken back here before a navigation key or a click moves off it, and
+    ' the current cell stands on the empty last row with Mono's mark of a row being added, from
+    ' which Mono's own take-back is harmless.
+    Private steppingOn As Boolean
+
+    Private Sub Grids_KeyDown(ByVal sender As Object, ByVal e As EventArgs) Handles TabPerc_afdDataGridView.KeyDown, TabwerkDataGridView.KeyDown, TabfustDataGridView.KeyDown, TabPerc_afdDataGridView.MouseDown, TabwerkDataGridView.MouseDown, TabfustDataGridView.MouseDown
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        Dim source As BindingSource = CType(grid.DataSource, BindingSource)
+        If grid.IsCurrentCellInEditMode OrElse Not (TypeOf source.Current Is DataRowView AndAlso CType(source.Current, DataRowView).IsNew) Then Exit Sub
+        If Not CType(source.Current, DataRowView).Row.ItemArray.All(Function(value) IsDBNull(value)) Then Exit Sub
+        If TypeOf e Is KeyEventArgs AndAlso Not {Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Tab, Keys.Enter, Keys.Home, Keys.End, Keys.PageUp, Keys.PageDown}.Contains(CType(e, KeyEventArgs).KeyCode) Then Exit Sub
+        Dim column As Integer = grid.CurrentCell.ColumnIndex
+        MarkNewRow(grid, False)
+        grid.CurrentCell = Nothing
+        source.CancelEdit()
+        NewLastRow(grid)
+        MarkNewRow(grid, True)
+        steppingOn = True
+        grid.CurrentCell = grid(column, grid.NewRowIndex)
+        steppingOn = False
+    End Sub
+
+    ' An empty last row of the grid's own, after the rows of the table.
+    Private Shared Sub NewLastRow(ByVal grid As DataGridView)
+        grid.AllowUserToAddRows = False
+        grid.AllowUserToAddRows = True
+    End Sub
+
+    ' Mono keeps that mark in a field of its own grid; on .NET there is none and nothing is done.
+    Private Shared Sub MarkNewRow(ByVal grid As DataGridView, ByVal adding As Boolean)
+        Dim field As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If field IsNot Nothing Then field.SetValue(grid, adding)
+    End Sub
+
+    ' A row that still lacks its ID is not committed yet: it stays a new row until the ID is typed,
+    ' with an empty last row after it, so that Mono neither takes it back nor adds another.
     Private Sub Grids_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles TabPerc_afdDataGridView.CellEndEdit, TabwerkDataGridView.CellEndEdit, TabfustDataGridView.CellEndEdit
         Dim grid As DataGridView = CType(sender, DataGridView)
         Dim source As BindingSource = CType(grid.DataSource, BindingSource)
         source.RaiseListChangedEvents = grid.Rows.Count <= source.Count
-        source.EndEdit()
+        Try
+            source.EndEdit()
+        Catch missingID As NoNullAllowedException
+            MarkNewRow(grid, False)
+            NewLastRow(grid)
+        End Try
         source.RaiseListChangedEvents = True
     End Sub
 

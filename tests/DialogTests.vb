@@ -62,6 +62,39 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub ArrowKeysIntoAndOffTheNewRowAddNoRow()
+        Dim main As frmmain = Start()
+        main.Butkoppeltabellen.PerformClick()
+        Dim tables As frmkoppeltabelen = plukscan2011.My.MyProject.Forms.frmkoppeltabelen
+        For Each grid As DataGridView In {tables.TabPerc_afdDataGridView, tables.TabfustDataGridView}
+            grid.CurrentCell = grid(1, 1)
+            For Each key As Keys In {Keys.Down, Keys.Up, Keys.Down, Keys.Right, Keys.Up}
+                Press(grid, key)
+            Next
+            Assert.Equal(1, grid.CurrentCellAddress.Y)
+        Next
+        Click(tables.Butafsluiten, New Drawing.Point(5, 5))
+        Assert.Equal(2, Query("SELECT * FROM tabPerc_afd").Rows.Count)
+        Assert.Equal(2, Query("SELECT * FROM tabfust").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ANewRowBegunInItsDescriptionIsSavedOnceItsIDIsTyped()
+        Dim main As frmmain = Start()
+        main.Butkoppeltabellen.PerformClick()
+        Dim tables As frmkoppeltabelen = plukscan2011.My.MyProject.Forms.frmkoppeltabelen
+        Dim grid As DataGridView = tables.TabPerc_afdDataGridView
+        For Each typed As Tuple(Of Integer, String, Keys) In {Tuple.Create(1, "Oostkant", Keys.Tab), Tuple.Create(0, "P09", Keys.Return)}
+            Click(grid, grid.GetCellDisplayRectangle(typed.Item1, 2, False).Location + New Drawing.Size(5, 5))
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = typed.Item2
+            Press(grid.EditingControl, typed.Item3)
+        Next
+        Click(tables.Butafsluiten, New Drawing.Point(5, 5))
+        Assert.Equal({"P01 Noord 1,5", "P02 Zuid 2", "P09 Oostkant "}, Query("SELECT * FROM tabPerc_afd ORDER BY Percafd_ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
+
+    <Fact>
     Public Sub APlotSheetOfElevenStartsASecondColumnAndPrintsAfterYes()
         Execute("INSERT INTO tabPerc_afd (Percafd_ID, omschrijving) VALUES ('P03', 'c'), ('P04', 'd'), ('P05', 'e'), ('P06', 'f'), ('P07', 'g'), ('P08', 'h'), ('P09', 'i'), ('P10', 'j'), ('P11', 'k')")
         Dim main As frmmain = Start()

@@ -104,10 +104,24 @@ Public MustInherit Class JobTest
                End Sub
     End Function
 
-    ''' <summary>Presses a key in a control as the message loop hands it on, before the control's own handling.</summary>
+    ''' <summary>Presses a key in a control as the message loop hands it on: first to the control's own
+    ''' pre-processing, then, where that leaves it, to the control's window procedure.</summary>
     Protected Shared Sub Press(ByVal control As Control, ByVal key As Keys)
-        control.PreProcessMessage(Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero))
+        Dim message As Message = Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        If Not control.PreProcessMessage(message) Then Deliver(control, message)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a control with the left button at a point of its client area.</summary>
+    Protected Shared Sub Click(ByVal control As Control, ByVal point As Drawing.Point)
+        Dim position As New IntPtr(point.Y << 16 Or point.X)
+        Deliver(control, Message.Create(control.Handle, &H201, New IntPtr(1), position))
+        Deliver(control, Message.Create(control.Handle, &H202, IntPtr.Zero, position))
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Deliver(ByVal control As Control, ByVal message As Message)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {message})
     End Sub
 
     Protected Shared Sub Execute(ByVal sql As String)
