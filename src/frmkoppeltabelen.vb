@@ -66,8 +66,7 @@ Public Class frmkoppeltabelen
         If TypeOf e Is KeyEventArgs AndAlso Not {Keys.Up, Keys.Down, Keys.Left, Keys.Right, Keys.Tab, Keys.Enter, Keys.Home, Keys.End, Keys.PageUp, Keys.PageDown}.Contains(CType(e, KeyEventArgs).KeyCode) Then Exit Sub
         Dim column As Integer = grid.CurrentCell.ColumnIndex
         MarkNewRow(grid, False)
-        grid.CurrentCell = Nothing
-        source.CancelEdit()
+        Grids_Leave(sender, e)
         NewLastRow(grid)
         MarkNewRow(grid, True)
         steppingOn = True
