@@ -50,10 +50,10 @@ Public Class frmmain
             Dim fileplukscan As String =
                              "C:\plukloon\plukscan\Data_Read.exe plukscan.dat,2," & Str(compoort) & ",1,1,1,1,1,0,0,0,2,2"
             ' This assignment replaces the one above, so Data_Read.exe is always started from the
-            ' application folder. The output file name, the port and the fixed arguments are
-            ' passed to it unchanged.
-            fileplukscan = My.Application.Info.DirectoryPath & "\" &
-                           "Data_Read.exe plukscan.dat,2," & Str(compoort) & ",1,1,1,1,1,0,0,0,2,2"
+            ' application folder; its path is quoted, so a folder with a space in its name stays one
+            ' path. The output file name, the port and the fixed arguments are passed to it unchanged.
+            fileplukscan = Chr(34) & My.Application.Info.DirectoryPath & "\" &
+                           "Data_Read.exe" & Chr(34) & " plukscan.dat,2," & Str(compoort) & ",1,1,1,1,1,0,0,0,2,2"
             ' With Wait set to True, Shell blocks until Data_Read.exe exits, so plukscan.dat is
             ' complete before it is read. The hidden window style means the user sees nothing of
             ' that program.
@@ -80,7 +80,8 @@ Public Class frmmain
                 MsgBox("Er zijn geen gegevens om in te lezen,  Controleer scanner en probeer het nog een keer.")
                 Exit Sub
             End If
-            Dim objReader As New StreamReader(My.Application.Info.DirectoryPath & "\plukscan.dat")
+            ' Read from the working folder, where Data_Read.exe writes it and where it was cleared and found.
+            Dim objReader As New StreamReader("plukscan.dat")
 
             Dim strline As String
 
@@ -134,7 +135,7 @@ Public Class frmmain
 
         ' The Using block closes the file even when an exception leaves the loop.
         Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser( _
-        My.Application.Info.DirectoryPath & "\plukscan.dat")
+        "plukscan.dat")
             MyReader.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
             MyReader.SetDelimiters(",")
             ' MoveLast puts the bound TellerTextBox on the last row, so its text is that row's

@@ -5,7 +5,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ImportNumbersTheScannerLinesOnAndSkipsAMalformedOne()
         Dim main As frmmain = Start()
-        File.WriteAllLines(Path.Combine(plukscan2011.My.MyProject.Application.Info.DirectoryPath, "plukscan.dat"), {
+        File.WriteAllLines("plukscan.dat", {
             "1,2026-12-18 11:00:00,P#P01,W#W01,F#F01,N#007,R#12,A#3",
             "1,""P#P01""X,N#010",
             "2,N#008,A#,2026-12-18 11:05:00,F#F02,P#P02,W#W01,R#5",
