@@ -5,7 +5,8 @@ Imports System.IO
 ''' copies the five stored values into the controls, OK writes them back and closes, and Cancel
 ''' closes without saving. OK also applies the row-number option straight away to the main form's
 ''' grid. Button1 loads a scan program onto the scanner: it checks the port, asks for confirmation,
-''' lets the user pick a program file, writes the loader's ini file, then starts the loader hidden.
+''' lets the user pick a program file, writes the loader's ini file, then starts the loader with the
+''' focus.
 ''' </summary>
 Public Class frminstellingen
 
@@ -49,9 +50,9 @@ Public Class frminstellingen
             writer.WriteLine("2")
             writer.WriteLine("1")
             writer.Close()
-            ' With Wait set to False, Shell returns at once; the keystrokes that follow go to
-            ' whichever window has focus at that moment.
-            loadprog = Shell(commandtext, AppWinStyle.Hide, False, -1)
+            ' With Wait set to False, Shell returns at once; the loader starts with the focus, so the
+            ' keystrokes that follow go to it and not to this form.
+            loadprog = Shell(commandtext, AppWinStyle.NormalFocus, False, -1)
             SendKeys.Send("C")
             SendKeys.Send("{ENTER}")
 
