@@ -5,12 +5,14 @@
 Public Class frmkoppeltabelen
 
     ''' <summary>
-    ''' Commits only the pending edit of the plot/department grid, but UpdateAll still writes
-    ''' changed rows of all three tables.
+    ''' Commits the pending edits of all three grids, and UpdateAll writes changed rows of all three
+    ''' tables.
     ''' </summary>
     Private Sub TabPerc_afdBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPerc_afdBindingNavigatorSaveItem.Click
         Me.Validate()
         Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TabfustBindingSource.EndEdit()
+        Me.TabwerkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
 
     End Sub
