@@ -9,23 +9,23 @@ Public Class Frmprinformbarcodeskoppeltabbelen
     ''' so it must be set before the form is first shown; any other value leaves only the title
     ''' label.
     ''' </summary>
-    Public hulpvar As Integer
+    Public koppeltabel As Integer
     ''' <summary>
     ''' Runs once when the form first loads. Each branch uses the same pattern and its own column
     ''' offsets.
     ''' </summary>
     Private Sub Frmprinformbarcodeskoppeltabbelen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim value, locatiex As Integer
+        Dim aantal, locatiex As Integer
         Dim rw As DataRow
         Dim lbl As Label
         Dim PIC As PictureBox
         Dim lblomschrijving As Label
         Dim locatiey As Integer
         ' Running count of rows placed so far; the column breaks below compare against it.
-        value = 0
+        aantal = 0
         ' Every branch writes the sheet title into Label1 and starts at the top of the first
         ' column before looping.
-        Select Case hulpvar
+        Select Case koppeltabel
             Case 1
                 Me.Label1.Text = "Barcodes Perceel/afdeling"
                 ' Each item occupies a 90-pixel band starting at this y; the first column's left
@@ -39,9 +39,9 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     lbl = New Label()
                     PIC = New PictureBox()
                     lblomschrijving = New Label()
-                    ' Counted before placement, so the first row gives value = 1 and the tenth
-                    ' gives value = 10.
-                    value = value + 1
+                    ' Counted before placement, so the first row gives aantal = 1 and the tenth
+                    ' gives aantal = 10.
+                    aantal = aantal + 1
 
                     lbl.Visible = True
                     ' The code label sits 50 pixels right of the column edge at the top of the
@@ -52,7 +52,7 @@ Public Class Frmprinformbarcodeskoppeltabbelen
 
                     ' The label shows the raw Percafd_ID value; the same value selects the barcode
                     ' image below.
-                    lbl.Text = rw("Percafd_ID".ToString)
+                    lbl.Text = rw("Percafd_ID")
                     PIC.Visible = True
                     ' The picture sits 23 pixels below the code label at the column edge, so the
                     ' first one is at (1, 43).
@@ -60,7 +60,7 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     ' Maps each known ID to its embedded barcode image resource. An ID with no
                     ' matching Case leaves the picture box without an image, while its code and
                     ' description labels are still shown.
-                    Select Case rw("Percafd_ID".ToString)
+                    Select Case rw("Percafd_ID")
                         Case "P01"
                             PIC.Image = My.Resources.Resourceplukscan.P01
                         Case "P02"
@@ -140,20 +140,20 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     If rw.IsNull("omschrijving") = True Then
                         lblomschrijving.Text = ""
                     Else
-                        lblomschrijving.Text = rw("omschrijving".ToString)
+                        lblomschrijving.Text = rw("omschrijving")
                     End If
                     ' Moves to the next band: the first column holds y = 20, 110, …, 830 for rows
                     ' 1 to 10.
                     locatiey = locatiey + 90
                     ' After the tenth row the next item starts a new column at the top, so row 11
                     ' has its code label at (255, 20).
-                    If value = 10 Then
+                    If aantal = 10 Then
                         locatiey = 20
                         locatiex = 205
                     End If
                     ' After the twentieth row a third column begins at x = 415, so row 21 has its
                     ' code label at (465, 20).
-                    If value = 20 Then
+                    If aantal = 20 Then
                         locatiey = 20
                         locatiex = 415
                     End If
@@ -170,7 +170,7 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     lbl = New Label()
                     PIC = New PictureBox()
                     lblomschrijving = New Label()
-                    value = value + 1
+                    aantal = aantal + 1
 
 
                     lbl.Visible = True
@@ -180,12 +180,12 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     lbl.TextAlign = ContentAlignment.MiddleCenter
                     Me.Controls.Add(lbl)
 
-                    lbl.Text = rw("Werk_ID".ToString)
+                    lbl.Text = rw("Werk_ID")
                     PIC.Visible = True
                     PIC.Location = New Point(locatiex, locatiey + 23)
                     ' Work IDs select their own embedded barcode images; unmatched IDs leave the
                     ' picture empty.
-                    Select Case rw("Werk_ID".ToString)
+                    Select Case rw("Werk_ID")
                         Case "W01"
                             PIC.Image = My.Resources.Resourceplukscan.W01
                         Case "W02"
@@ -243,13 +243,13 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     If rw.IsNull("werk omschrijving") = True Then
                         lblomschrijving.Text = ""
                     Else
-                        lblomschrijving.Text = rw("werk omschrijving".ToString)
+                        lblomschrijving.Text = rw("werk omschrijving")
                     End If
                     locatiey = locatiey + 90
                     ' Only one column break exists here: after row 10 the layout jumps to x = 400,
                     ' so row 11's code label is at (455, 20). Later rows keep stepping down in
                     ' that column.
-                    If value = 10 Then
+                    If aantal = 10 Then
                         locatiey = 20
                         locatiex = 400
                     End If
@@ -270,19 +270,19 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     PIC = New PictureBox()
                     lblomschrijving = New Label()
 
-                    value = value + 1
+                    aantal = aantal + 1
 
                     lbl.Visible = True
                     lbl.Location = New Point(locatiex + 50, locatiey)
                     lbl.TextAlign = ContentAlignment.MiddleCenter
                     Me.Controls.Add(lbl)
 
-                    lbl.Text = rw("Fust_ID".ToString)
+                    lbl.Text = rw("Fust_ID")
                     PIC.Visible = True
                     PIC.Location = New Point(locatiex, locatiey + 23)
                     ' Crate IDs map to their embedded barcode images in the same way; unmatched
                     ' IDs leave the picture empty.
-                    Select Case rw("Fust_ID".ToString)
+                    Select Case rw("Fust_ID")
                         Case "F01"
                             PIC.Image = My.Resources.Resourceplukscan.F01
                         Case "F02"
@@ -336,12 +336,12 @@ Public Class Frmprinformbarcodeskoppeltabbelen
                     If rw.IsNull("omschrijving") = True Then
                         lblomschrijving.Text = ""
                     Else
-                        lblomschrijving.Text = rw("omschrijving".ToString)
+                        lblomschrijving.Text = rw("omschrijving")
                     End If
                     locatiey = locatiey + 90
                     ' As on the work sheet, the switch to x = 400 happens once, after the tenth
                     ' crate row.
-                    If value = 10 Then
+                    If aantal = 10 Then
                         locatiey = 20
                         locatiex = 400
                     End If

@@ -145,8 +145,8 @@ Public Class frmkoppeltabelen
         Me.TabwerkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
         Dim formafdrukken As Integer
-        ' hulpvar tells the sheet form which table to show: 1 here, 2 for work, 3 for crates.
-        Frmprinformbarcodeskoppeltabbelen.hulpvar = 1
+        ' koppeltabel tells the sheet form which table to show: 1 here, 2 for work, 3 for crates.
+        Frmprinformbarcodeskoppeltabbelen.koppeltabel = 1
         ' Show followed by Refresh paints the sheet before the modal question appears, so
         ' PrintForm1 has a drawn form to print.
         Frmprinformbarcodeskoppeltabbelen.Show()
@@ -160,7 +160,7 @@ Public Class frmkoppeltabelen
     End Sub
 
     ''' <summary>
-    ''' Same sequence as the plot/department button, with hulpvar 2.
+    ''' Same sequence as the plot/department button, with koppeltabel 2.
     ''' </summary>
     Private Sub Butbarcodesafdrukkenwerkfust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butbarcodesafdrukkenwerkfust.Click
         Me.Validate()
@@ -169,7 +169,7 @@ Public Class frmkoppeltabelen
         Me.TabwerkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
         Dim formafdrukken As Integer
-        Frmprinformbarcodeskoppeltabbelen.hulpvar = 2
+        Frmprinformbarcodeskoppeltabbelen.koppeltabel = 2
         Frmprinformbarcodeskoppeltabbelen.Show()
         Frmprinformbarcodeskoppeltabbelen.Refresh()
         formafdrukken = MsgBox("Barcode vel afdrukken  ? ", vbYesNo)
@@ -181,7 +181,7 @@ Public Class frmkoppeltabelen
     End Sub
 
     ''' <summary>
-    ''' Same sequence again, with hulpvar 3.
+    ''' Same sequence again, with koppeltabel 3.
     ''' </summary>
     Private Sub Barcodesafdrukkenfust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Barcodesafdrukkenfust.Click
         Me.Validate()
@@ -190,7 +190,7 @@ Public Class frmkoppeltabelen
         Me.TabwerkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
         Dim formafdrukken As Integer
-        Frmprinformbarcodeskoppeltabbelen.hulpvar = 3
+        Frmprinformbarcodeskoppeltabbelen.koppeltabel = 3
         Frmprinformbarcodeskoppeltabbelen.Show()
         Frmprinformbarcodeskoppeltabbelen.Refresh()
         formafdrukken = MsgBox("Barcode vel afdrukken  ? ", vbYesNo)
