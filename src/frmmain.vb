@@ -26,9 +26,8 @@ Public Class frmmain
 
         MyResponse = MsgBox("Om gegevens te uploaden selecteerd u   (2)Upload   op het apparaat.    Doorgaan ?", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Upload gegevens van apparaat naar Plukscan")
 
-        ' A value of 1 is MsgBoxResult.Ok; Cancel ends the handler without touching the port or
-        ' any file.
-        If MyResponse = 1 Then
+        ' Cancel ends the handler without touching the port or any file.
+        If MyResponse = MsgBoxResult.Ok Then
 
             ' The import stops here when compoortaanwezig returns False for the configured port,
             ' before any external program runs.
@@ -57,7 +56,7 @@ Public Class frmmain
             ' With Wait set to True, Shell blocks until Data_Read.exe exits, so plukscan.dat is
             ' complete before it is read. The hidden window style means the user sees nothing of
             ' that program.
-            Dim result As Integer = Shell(fileplukscan, AppWinStyle.Hide, True)
+            Shell(fileplukscan, AppWinStyle.Hide, True)
             Application.DoEvents()
 
             ' This progress bar is tied to no work. It runs 100 steps of 50 ms, about five
@@ -124,13 +123,6 @@ Public Class frmmain
 
         Dim recordIn() As String
         Dim plukscanteller As Long
-        Dim rijnummerDatagridview As Integer
-
-
-        If GetSetting("plukscan", "instellingen", "rijnummerweergeven", CStr(False)) Then
-                rijnummerDatagridview = 5
-            Else : rijnummerDatagridview = 5
-            End If
 
 
         ' The Using block closes the file even when an exception leaves the loop.
@@ -345,14 +337,14 @@ Public Class frmmain
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim plukkernummer As Integer
-        Dim impfust As Date
+        Dim datumtijd As Date
         Dim teller As Integer
         For teller = PlukscanDataGridView.RowCount - 1 To 0 Step -1
             plukkernummer = PlukscanDataGridView.Item(4, teller).Value
-            impfust = PlukscanDataGridView.Item(1, teller).Value
+            datumtijd = PlukscanDataGridView.Item(1, teller).Value
             For teller2 As Integer = teller - 1 To 0 Step -1
                 If PlukscanDataGridView.Item(4, teller2).Value = plukkernummer Then
-                    PlukscanDataGridView.Item(8, teller2).Value = impfust
+                    PlukscanDataGridView.Item(8, teller2).Value = datumtijd
                     PlukscanDataGridView.Item(8, teller2).Style.BackColor = Color.Yellow
                     Exit For
                 End If
@@ -367,14 +359,14 @@ Public Class frmmain
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim plukkernummer As Integer
-        Dim impfust As Date
+        Dim datumtijd As Date
         Dim teller As Integer
         For teller = PlukscanDataGridView.RowCount - 1 To 0 Step -1
             plukkernummer = PlukscanDataGridView.Item(4, teller).Value
-            impfust = PlukscanDataGridView.Item(1, teller).Value
+            datumtijd = PlukscanDataGridView.Item(1, teller).Value
             For teller2 As Integer = teller - 1 To 0 Step -1
                 If PlukscanDataGridView.Item(4, teller2).Value = plukkernummer Then
-                    PlukscanDataGridView.Item(8, teller2).Value = impfust
+                    PlukscanDataGridView.Item(8, teller2).Value = datumtijd
                     PlukscanDataGridView.Item(8, teller2).Style.BackColor = Color.Yellow
                     Exit For
                 End If
@@ -393,14 +385,14 @@ Public Class frmmain
     ''' </summary>
     Private Sub Butberekentijd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butberekentijd.Click
         Dim plukkernummer As Integer
-        Dim impfust As Date
+        Dim datumtijd As Date
         Dim teller As Integer
         For teller = 0 To PlukscanDataGridView.RowCount - 1
             plukkernummer = PlukscanDataGridView.Item(4, teller).Value
-            impfust = PlukscanDataGridView.Item(1, teller).Value
+            datumtijd = PlukscanDataGridView.Item(1, teller).Value
             For teller2 As Integer = teller + 1 To PlukscanDataGridView.RowCount - 1
                 If PlukscanDataGridView.Item(4, teller2).Value = plukkernummer Then
-                    PlukscanDataGridView.Item(8, teller2).Value = impfust
+                    PlukscanDataGridView.Item(8, teller2).Value = datumtijd
                     PlukscanDataGridView.Item(8, teller2).Style.BackColor = Color.Yellow
                     Exit For
                 End If
@@ -420,7 +412,7 @@ Public Class frmmain
     ''' </summary>
     Private Sub berekentijd()
         Dim plukkernummer As Integer
-        Dim impfust As Date
+        Dim datumtijd As Date
         Dim teller As Integer
 
         ' When this is on, the group start time comes from the stored setting, or from the user
@@ -462,11 +454,11 @@ Public Class frmmain
         ' match, so each row passes its time only to the nearest later row of the same picker.
         For teller = 0 To PlukscanDataGridView.RowCount - 1
             plukkernummer = CInt(PlukscanDataGridView.Item("PlukkerNRDataGridViewTextBoxColumn", teller).Value)
-            impfust = PlukscanDataGridView.Item(1, teller).Value
+            datumtijd = PlukscanDataGridView.Item(1, teller).Value
 
             For teller2 As Integer = teller + 1 To PlukscanDataGridView.RowCount - 1
                 If PlukscanDataGridView.Item("PlukkerNRDataGridViewTextBoxColumn", teller2).Value = plukkernummer Then
-                    PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller2).Value = impfust
+                    PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", teller2).Value = datumtijd
                     Exit For
                 End If
             Next
