@@ -19,7 +19,6 @@ Public Class frminstellingen
             Exit Sub
         End If
         Dim Keuze As Integer
-        Dim loadprog As Object
         Dim commandtext As String
         Dim writer As StreamWriter
 
@@ -52,7 +51,7 @@ Public Class frminstellingen
             writer.Close()
             ' With Wait set to False, Shell returns at once; the loader starts with the focus, so the
             ' keystrokes that follow go to it and not to this form.
-            loadprog = Shell(commandtext, AppWinStyle.NormalFocus, False, -1)
+            Shell(commandtext, AppWinStyle.NormalFocus, False, -1)
             SendKeys.Send("C")
             SendKeys.Send("{ENTER}")
 

@@ -48,8 +48,6 @@ Module plukscanModule
         ' For example, "3" becomes "COM3", which must match one of the system's port names
         ' exactly.
         compoort = "COM" & compoort
-        Dim ser() As String
-        ser = IO.Ports.SerialPort.GetPortNames()
         For Each s As String In My.Computer.Ports.SerialPortNames
             If compoort = s Then Return True
         Next
