@@ -23,7 +23,7 @@ Partial Class frminstellingen
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frminstellingen))
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Butscanprogrammainstalleren = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtcompoort = New System.Windows.Forms.TextBox()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
@@ -42,17 +42,17 @@ Partial Class frminstellingen
         Me.txtbegintijdgroep = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
-        'Button1
+        'Butscanprogrammainstalleren
         '
-        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button1.Image = My.Resources.Resourceplukscan.progdownloadapparaat
-        Me.Button1.Location = New System.Drawing.Point(464, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(168, 81)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "&Scan programma installeren op apparaat"
-        Me.Button1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Butscanprogrammainstalleren.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Butscanprogrammainstalleren.Image = My.Resources.Resourceplukscan.progdownloadapparaat
+        Me.Butscanprogrammainstalleren.Location = New System.Drawing.Point(464, 12)
+        Me.Butscanprogrammainstalleren.Name = "Butscanprogrammainstalleren"
+        Me.Butscanprogrammainstalleren.Size = New System.Drawing.Size(168, 81)
+        Me.Butscanprogrammainstalleren.TabIndex = 0
+        Me.Butscanprogrammainstalleren.Text = "&Scan programma installeren op apparaat"
+        Me.Butscanprogrammainstalleren.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.Butscanprogrammainstalleren.UseVisualStyleBackColor = False
         '
         'Label1
         '
@@ -221,7 +221,7 @@ Partial Class frminstellingen
         Me.Controls.Add(Me.Butannuleren)
         Me.Controls.Add(Me.txtcompoort)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Butscanprogrammainstalleren)
         Me.Controls.Add(Me.ShapeContainer1)
         Me.Name = "frminstellingen"
         Me.Text = "frminstellingen"
@@ -229,7 +229,7 @@ Partial Class frminstellingen
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Butscanprogrammainstalleren As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtcompoort As System.Windows.Forms.TextBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog

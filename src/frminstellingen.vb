@@ -4,13 +4,13 @@ Imports System.IO
 ''' Keeps the scanner settings in the per-user registry store under "plukscan"/"instellingen": Load
 ''' copies the five stored values into the controls, OK writes them back and closes, and Cancel
 ''' closes without saving. OK also applies the row-number option straight away to the main form's
-''' grid. Button1 loads a scan program onto the scanner: it checks the port, asks for confirmation,
-''' lets the user pick a program file, writes the loader's ini file, then starts the loader with the
-''' focus.
+''' grid. Butscanprogrammainstalleren loads a scan program onto the scanner: it checks the port,
+''' asks for confirmation, lets the user pick a program file, writes the loader's ini file, then
+''' starts the loader with the focus.
 ''' </summary>
 Public Class frminstellingen
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Butscanprogrammainstalleren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Butscanprogrammainstalleren.Click
 
         ' If the port check fails, the method stops before any prompt, so ag_load.ini is not
         ' touched.

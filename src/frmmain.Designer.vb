@@ -40,7 +40,7 @@ Partial Class frmmain
         Me.Butkoppeltabellen = New System.Windows.Forms.Button()
         Me.TellerTextBox = New System.Windows.Forms.TextBox()
         Me.Butwissen = New System.Windows.Forms.Button()
-        Me.but = New System.Windows.Forms.Button()
+        Me.Butscanneruitlezen = New System.Windows.Forms.Button()
         Me.Butberekentijd = New System.Windows.Forms.Button()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
@@ -120,7 +120,7 @@ Partial Class frmmain
         Me.GroupBox1.Controls.Add(Me.Butkoppeltabellen)
         Me.GroupBox1.Controls.Add(Me.TellerTextBox)
         Me.GroupBox1.Controls.Add(Me.Butwissen)
-        Me.GroupBox1.Controls.Add(Me.but)
+        Me.GroupBox1.Controls.Add(Me.Butscanneruitlezen)
         Me.GroupBox1.Controls.Add(Me.Butberekentijd)
         Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupBox1.Location = New System.Drawing.Point(0, 546)
@@ -296,17 +296,17 @@ Partial Class frmmain
         Me.Butwissen.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.Butwissen.UseVisualStyleBackColor = True
         '
-        'but
+        'Butscanneruitlezen
         '
-        Me.but.Image = CType(resources.GetObject("but.Image"), System.Drawing.Image)
-        Me.but.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.but.Location = New System.Drawing.Point(12, 13)
-        Me.but.Name = "but"
-        Me.but.Size = New System.Drawing.Size(71, 80)
-        Me.but.TabIndex = 0
-        Me.but.Text = "&Scanner uitlezen"
-        Me.but.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.but.UseVisualStyleBackColor = True
+        Me.Butscanneruitlezen.Image = CType(resources.GetObject("Butscanneruitlezen.Image"), System.Drawing.Image)
+        Me.Butscanneruitlezen.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.Butscanneruitlezen.Location = New System.Drawing.Point(12, 13)
+        Me.Butscanneruitlezen.Name = "Butscanneruitlezen"
+        Me.Butscanneruitlezen.Size = New System.Drawing.Size(71, 80)
+        Me.Butscanneruitlezen.TabIndex = 0
+        Me.Butscanneruitlezen.Text = "&Scanner uitlezen"
+        Me.Butscanneruitlezen.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.Butscanneruitlezen.UseVisualStyleBackColor = True
         '
         'Butberekentijd
         '
@@ -659,7 +659,7 @@ Partial Class frmmain
 
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents but As System.Windows.Forms.Button
+    Friend WithEvents Butscanneruitlezen As System.Windows.Forms.Button
     Friend WithEvents Butwissen As System.Windows.Forms.Button
     Friend WithEvents PlukscanDataSet As plukscan2011.plukscanDataSet
     Friend WithEvents PlukscanBindingSource As System.Windows.Forms.BindingSource

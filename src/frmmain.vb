@@ -13,7 +13,7 @@ Public Class frmmain
     ''' dump file, run Data_Read.exe to write plukscan.dat, count its lines, then import it with
     ''' schrijftxtdatanaardatabase.
     ''' </summary>
-    Private Sub but_Click(sender As Object, e As EventArgs) Handles but.Click
+    Private Sub Butscanneruitlezen_Click(sender As Object, e As EventArgs) Handles Butscanneruitlezen.Click
         Dim compoort As String = GetSetting("plukscan", "instellingen", "compoort", "")
 
         If compoort = "" Then

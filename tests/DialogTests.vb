@@ -37,7 +37,7 @@ Public Class DialogTests
                Sub(f)
                    Dim settings As frminstellingen = CType(f, frminstellingen)
                    settings.txtcompoort.Text = "99"
-                   Answer(AddressOf settings.Button1.PerformClick, Reply(DialogResult.OK, "Com poort 99 is niet aanwezig"))
+                   Answer(AddressOf settings.Butscanprogrammainstalleren.PerformClick, Reply(DialogResult.OK, "Com poort 99 is niet aanwezig"))
                    settings.Butannuleren.PerformClick()
                End Sub)
         Assert.False(File.Exists("C:/plukscan/ag_load.ini"))
