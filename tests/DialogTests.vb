@@ -1,4 +1,4 @@
-''' <summary>Jobs 10 to 13: settings, lookup tables with their barcode sheets, and registration.</summary>
+''' <summary>Settings, lookup tables with their barcode sheets, and registration.</summary>
 Public Class DialogTests
     Inherits JobTest
 

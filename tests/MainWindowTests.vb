@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 9 of the main window.</summary>
+''' <summary>The main window's jobs.</summary>
 Public Class MainWindowTests
     Inherits JobTest
 

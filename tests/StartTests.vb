@@ -1,4 +1,4 @@
-''' <summary>Job 1: the start, behind the expiry check and the registration dialog.</summary>
+''' <summary>The start, behind the expiry check and the registration dialog.</summary>
 Public Class StartTests
     Inherits JobTest
 
